@@ -582,6 +582,9 @@ Public Class frmTeathData2
         If (CheckBox4.Checked = True) Then
             staic &= CheckBox4.Text & " "
         End If
+        If (CheckBox9.Checked = True) Then
+            staic &= CheckBox9.Text & " "
+        End If
         If (CheckBox5.Checked = True) Then
             staic &= CheckBox5.Text & " "
         End If
@@ -593,11 +596,6 @@ Public Class frmTeathData2
         End If
         If (CheckBox8.Checked = True) Then
             staic &= CheckBox8.Text & " "
-        End If
-        ' Boxes are read in name order, not label order. CheckBox9 carries "15" but comes after
-        ' CheckBox8 ("21"), so ticking 15, 16 and 21 gives "16 21 15 ".
-        If (CheckBox9.Checked = True) Then
-            staic &= CheckBox9.Text & " "
         End If
         If (CheckBox10.Checked = True) Then
             staic &= CheckBox10.Text & " "

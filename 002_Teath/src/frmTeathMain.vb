@@ -109,14 +109,13 @@ Public Class frmTeathMain
         Static Hour As Long
 
         Second = Second + 1
-        ' This is set before the rollover check, so it shows 60 for one tick and then 1.
-        ToolStripStatusLabel6.Text = Second
 
         If Second = 60 Then
             Minute = Minute + 1
             Second = 0
             ToolStripStatusLabel5.Text = Minute
         End If
+        ToolStripStatusLabel6.Text = Second
 
         ' Minute only reaches 60 from the increment above, so the hour rolls over on the same tick
         ' as the 60th minute.
