@@ -7,10 +7,6 @@ Namespace OleDb
     Public Class OleDbConnection
         Friend ReadOnly Inner As SqliteConnection
 
-        Public Sub New()
-            Inner = New SqliteConnection()
-        End Sub
-
         Public Sub New(ByVal connectionString As String)
             Inner = New SqliteConnection(connectionString)
         End Sub

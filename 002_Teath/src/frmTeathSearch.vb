@@ -26,9 +26,10 @@ Public Class frmTeathSearch
             Return
         End If
         Dim da As New OleDb.OleDbDataAdapter("select * from search where FName like ? or FaName like ? or Famlly like ?", conn)
-        da.SelectCommand.Parameters.AddWithValue("@FName", "%" & TextBox1.Text & "%")
-        da.SelectCommand.Parameters.AddWithValue("@FaName", "%" & TextBox1.Text & "%")
-        da.SelectCommand.Parameters.AddWithValue("@Famlly", "%" & TextBox1.Text & "%")
+        Dim pattern As String = "%" & TextBox1.Text & "%"
+        da.SelectCommand.Parameters.AddWithValue("@FName", pattern)
+        da.SelectCommand.Parameters.AddWithValue("@FaName", pattern)
+        da.SelectCommand.Parameters.AddWithValue("@Famlly", pattern)
         ds.Clear()
         da.Fill(ds, "Search")
     End Sub
