@@ -14,7 +14,7 @@ Public Class frmTeathMain
 
     Private Sub frmTeathMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         'On Error Resume Next
-        Application.Exit()
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub frmTeathMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -18,6 +18,17 @@ Public Class MainWindowTests
         Assert.IsTrue(main.Timer1.Enabled Xor main.Timer2.Enabled)
     End Sub
 
+    <Test()> Public Sub ClosingTheMainWindowClosesTheOpenForms()
+        Dim main As New frmTeathMain()
+        main.Show()
+        main.MNUS2000B.PerformClick()
+        Dim search = Opened(Of frmTeathSearch)()
+        main.Close()
+        ' Takes the quit message that Application.Exit posts, so that it ends no later loop.
+        Application.DoEvents()
+        Assert.IsTrue(main.IsDisposed And search.IsDisposed)
+    End Sub
+
     <Test()> Public Sub ElapsedSecondsRollOverIntoAMinute()
         Dim main As New frmTeathMain()
         Dim tick = GetType(frmTeathMain).GetMethod("Timer3_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
