@@ -553,6 +553,11 @@ Public Class frmTeathData2
             ' such as "12.00".
             cmd.Parameters.AddWithValue("@RelVAL", CStr(dbval))
             cmd.ExecuteNonQuery()
+            ' Under Resume Next a failed insert only sets Err: it is shown, and no success is reported.
+            If (Err.Number <> 0) Then
+                MessageBox.Show("لم يتم ادخال المعلومات" & vbCrLf & Err.Description, "خطأ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             cmd.Parameters.Clear()
             con.Close()
             MessageBox.Show("تم ادخال المعلومات بنجاح", "ادخال ناجح", MessageBoxButtons.OK, MessageBoxIcon.Information)

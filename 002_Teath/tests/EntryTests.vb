@@ -77,4 +77,15 @@ Public Class EntryTests
         Click(data2.Button1)
         Assert.AreEqual("15 16 21 ", Query("select STeath from Medecin").Rows(0)(0))
     End Sub
+
+    <Test()> Public Sub FailedTreatmentInsertIsNotReportedAsSaved()
+        Dim data2 As New frmTeathData2()
+        data2.Show()
+        data2.TextBox1.Text = "جيد"
+        data2.TextBox2.Text = "لا شيء"
+        data2.ComboBox1.Text = "سكري"
+        conn.Close()
+        Assert.AreEqual({"خطأ"}, Click(data2.Button1))
+        Assert.IsFalse(data2.Button2.Visible)
+    End Sub
 End Class
