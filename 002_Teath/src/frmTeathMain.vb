@@ -126,9 +126,6 @@ Public Class frmTeathMain
             ToolStripStatusLabel4.Text = Hour
         End If
 
-        Dim h As New Globalization.HijriCalendar
-        Dim t1 = h.GetType
-
         Dim ClDate As DateTime = DateTime.Now
 
         ' This changes the culture for all later formatting on this thread, including Format in
@@ -137,7 +134,7 @@ Public Class frmTeathMain
         Dim culDate As New Globalization.CultureInfo("ar-SA") ' Date appears in Arabic
 
         ToolStripStatusLabel1.Text = Format(Now(), "dd--MMMMM--yyyy")
-        ' The default calendar of ar-SA is not Gregorian, so this label differs from Label1.
+        ' The default calendar of ar-SA is not Gregorian, so this label differs from ToolStripStatusLabel1.
         ToolStripStatusLabel2.Text = ClDate.ToString("dd--MMMMM--yyyy", culDate)
         ToolStripStatusLabel3.Text = Format(Now(), "hh:mm:ss tt")
         NotifyIcon1.Text = "BradaVia"
