@@ -37,11 +37,11 @@ Public Class frmTeathData2
         If (ds.Tables(0).Rows.Count > 0) Then
             ' "Fixed" gives at least one digit before and two after the decimal point. A max ID of
             ' 12 becomes "12.00", and that text is what RelVAL receives on Save.
-            dbval = Format((Val(ds.Tables(0).Rows(0).Item(0))), "Fixed")
+            dbval = Format(Val(ds.Tables(0).Rows(0).Item(0)), "Fixed")
 
 
         Else
-            dbval = ("0")
+            dbval = "0"
         End If
         con.Close()
     End Sub
@@ -551,7 +551,7 @@ Public Class frmTeathData2
             cmd.Parameters.AddWithValue("@DTeath", dynmic)
             ' Links this treatment row to the Personal record found at load, as formatted text
             ' such as "12.00".
-            cmd.Parameters.AddWithValue("@RelVAL", CStr(dbval))
+            cmd.Parameters.AddWithValue("@RelVAL", dbval)
             cmd.ExecuteNonQuery()
             ' Under Resume Next a failed insert only sets Err: it is shown, and no success is reported.
             If (Err.Number <> 0) Then

@@ -25,7 +25,7 @@ Public Class frmTeathData3
             cmd.Parameters.AddWithValue("@Paied", Val(TextBox2.Text))
             cmd.Parameters.AddWithValue("@Still", Val(TextBox3.Text))
             cmd.Parameters.AddWithValue("@Des", TextBox4.Text)
-            cmd.Parameters.AddWithValue("@RelVAL", CStr(dbval))
+            cmd.Parameters.AddWithValue("@RelVAL", dbval)
             cmd.ExecuteNonQuery()
             cmd.Parameters.Clear()
             MessageBox.Show("تم ادخال المعلومات بنجاح", "ادخال ناجح", MessageBoxButtons.OK, MessageBoxIcon.Information)
