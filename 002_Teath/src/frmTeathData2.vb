@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class frmTeathData2
     ''' <summary>
-    ''' Holds the result of check() for the current Save click.
-    ''' </summary>
-    Dim checktext As Boolean
-    ''' <summary>
     ''' Space-separated labels of the ticked permanent teeth, rebuilt by addtostatic on every Save.
     ''' </summary>
     Dim staic As String
@@ -529,10 +525,8 @@ Public Class frmTeathData2
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
-        checktext = False
         ' Nothing is written unless all three text inputs are non-empty.
-        checktext = check()
-        If (checktext = True) Then
+        If (check() = True) Then
             ' Both builders must run before the parameters are bound, because AddWithValue reads
             ' staic and dynmic at the moment it is called.
             addtostatic()
