@@ -134,7 +134,8 @@ Public Class frmTeathMain
         Dim culDate As New Globalization.CultureInfo("ar-SA") ' Date appears in Arabic
 
         ToolStripStatusLabel1.Text = Format(Now(), "dd--MMMMM--yyyy")
-        ' The default calendar of ar-SA is not Gregorian, so this label differs from ToolStripStatusLabel1.
+        ' The default calendar of ar-SA is not Gregorian, so this label differs from
+        ' ToolStripStatusLabel1.
         ToolStripStatusLabel2.Text = ClDate.ToString("dd--MMMMM--yyyy", culDate)
         ToolStripStatusLabel3.Text = Format(Now(), "hh:mm:ss tt")
         NotifyIcon1.Text = "BradaVia"
